@@ -4,11 +4,11 @@ using System;
 using System.Runtime.CompilerServices;
 using System.Runtime.InteropServices;
 
-namespace RS
+namespace MTDLLCs
 {
     /// <summary>
     /// StandardModule marks this as a Visual Basic module, so its members can be called from VB
-    /// code without naming the class. Main owns the whole lifetime of the driver handle. It opens
+    /// code without naming the class. Run owns the whole lifetime of the driver handle. It opens
     /// the handle, runs exactly one command, then closes it.
     /// </summary>
     [StandardModule]
@@ -19,7 +19,7 @@ namespace RS
         /// one thread, so the last-error value read after each call belongs to that call.
         /// </summary>
         [STAThread]
-        public static void Main(string[] args)
+        public void Run(string[] args)
         {
             // val1 receives the digital input byte. val3 receives the RS-485 mode that the driver
             // reports back.
