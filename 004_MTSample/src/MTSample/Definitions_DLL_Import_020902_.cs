@@ -235,6 +235,21 @@ public struct RTCTIME
 }
 
 /// <summary>
+/// Eight UInt16 fields in the Win32 SYSTEMTIME order; reordering breaks the native layout.
+/// </summary>
+public struct SYSTEMTIME
+{
+    public UInt16 wYear;
+    public UInt16 wMonth;
+    public UInt16 wDayOfWeek;
+    public UInt16 wDay;
+    public UInt16 wHour;
+    public UInt16 wMinute;
+    public UInt16 wSecond;
+    public UInt16 wMilliseconds;
+}
+
+/// <summary>
 /// 監視状態取得構造体
 /// </summary>
 [StructLayout(LayoutKind.Sequential)]

@@ -159,7 +159,7 @@ Partial Friend Class Form1
 	End Sub
 
 	Private Sub Form1_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-		
+		MT_Close(g_hMT)
 	End Sub
 	
 	
