@@ -28,26 +28,6 @@ Public Class Form1Tests
         Return IO.File.ReadAllText(board)
     End Function
 
-    ' Runs action and returns the text of the message box it shows, closing the box.
-    Private Shared Function BoxText(action As Action) As String
-        Dim text As String = Nothing
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If f.GetType().Name = "MessageBoxForm" Then
-                                       t.Stop()
-                                       text = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-                                       f.Close()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        action()
-        t.Dispose()
-        Return text
-    End Function
-
     <Fact>
     Public Sub WindowOpensWithZeros()
         Open()
@@ -103,7 +83,10 @@ Public Class Form1Tests
         Open()
         Ctl(Of TextBox)("TextBox_CPU").Text = cpu
         Ctl(Of TextBox)("TextBox_MB").Text = mb
-        Assert.Equal(message, BoxText(Sub() Ctl(Of Button)("Button_START").PerformClick()))
+        Using boxes As New MessageBoxes()
+            Ctl(Of Button)("Button_START").PerformClick()
+            Assert.Equal({message}, boxes.Texts)
+        End Using
         Assert.True(Ctl(Of Button)("Button_START").Enabled)
         Assert.Contains("SIM_ALARM=0", BoardText())
     End Sub
@@ -111,6 +94,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub NoBoardShowsOpensErrorCode()
         IO.File.Delete(board)
-        Assert.Equal("MT_Open Error Code : 2", BoxText(Sub() Open()))
+        Using boxes As New MessageBoxes()
+            Open()
+            Assert.Equal({"MT_Open Error Code : 2"}, boxes.Texts)
+        End Using
     End Sub
 End Class
