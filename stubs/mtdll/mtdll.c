@@ -351,6 +351,7 @@ static void *monitor(void *arg)
         if (board_read(&b)) {
             TEMPVAL t;
             long f1 = board_get(&b, "FAN1", 0), f2 = board_get(&b, "FAN2", 0), bits = 0;
+            long smart = board_get(&b, "SIM_ALARM", 0) ? board_get(&b, "SIM_STATUS", 0) : 0;
             read_temp(&b, &t);
             post_message(d, mp->hWnd, mp->uiMessStatus, t.ucCPU + 256L * t.ucMB, f1 + 65536L * f2);
             if (t.ucCPU > mp->ucCPUth1) bits |= 0x01;
@@ -359,8 +360,7 @@ static void *monitor(void *arg)
             if (t.ucMB > mp->ucMBth2) bits |= 0x08;
             if (mp->usFan1th && f1 < mp->usFan1th) bits |= 0x10;
             if (mp->usFan2th && f2 < mp->usFan2th) bits |= 0x20;
-            if (board_get(&b, "SIM_ALARM", 0) && board_get(&b, "SIM_STATUS", 0))
-                bits |= 0x40 | board_get(&b, "SIM_STATUS", 0);
+            if (smart) bits |= 0x40 | smart;
             if (bits) {
                 post_message(d, mp->hWnd, mp->uiMess, bits, 0);
                 if (mp->bEventLog) event_log("monitoring alarm", bits);
@@ -481,9 +481,10 @@ static void *wdt_loop(void *arg)
         sleep_ms(50);
         pthread_mutex_lock(&wdt_lock);
         if (wdt.running && now_ms() >= wdt.deadline) {
+            char mode[8];
             wdt.running = 0;
-            board_set_num("WDT_MODE", "0x%02lX", wdt.mode);
-            board_set("WDT", "fired", NULL);
+            snprintf(mode, sizeof mode, "0x%02X", wdt.mode);
+            board_set("WDT", "fired", "WDT_MODE", mode, NULL);
         }
         pthread_mutex_unlock(&wdt_lock);
     }
