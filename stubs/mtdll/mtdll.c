@@ -50,6 +50,13 @@ static pthread_mutex_t board_lock = PTHREAD_MUTEX_INITIALIZER;
 
 static const char *board_path(void) { return getenv("MTDLL_BOARD"); }
 
+/* Reads the open board file's lines into b. */
+static void board_lines(BOARD *b, FILE *f)
+{
+    for (b->n = 0; b->n < MAXL && fgets(b->line[b->n], 256, f); b->n++)
+        b->line[b->n][strcspn(b->line[b->n], "\r\n")] = 0;
+}
+
 /* Reads the board; returns 0 with errno set when it can't be read. */
 static int board_read(BOARD *b)
 {
@@ -58,8 +65,7 @@ static int board_read(BOARD *b)
     if (!p) { errno = ENOENT; return 0; }
     if (!(f = fopen(p, "r"))) return 0;
     flock(fileno(f), LOCK_SH);
-    for (b->n = 0; b->n < MAXL && fgets(b->line[b->n], 256, f); b->n++)
-        b->line[b->n][strcspn(b->line[b->n], "\r\n")] = 0;
+    board_lines(b, f);
     fclose(f);
     return 1;
 }
@@ -89,8 +95,7 @@ static int board_set(const char *key, ...)
     pthread_mutex_lock(&board_lock);
     if (!(f = fopen(p, "r+"))) { int e = errno; pthread_mutex_unlock(&board_lock); errno = e; return 0; }
     flock(fileno(f), LOCK_EX);
-    for (b.n = 0; b.n < MAXL && fgets(b.line[b.n], 256, f); b.n++)
-        b.line[b.n][strcspn(b.line[b.n], "\r\n")] = 0;
+    board_lines(&b, f);
     __builtin_va_start(ap, key);
     for (const char *k = key; k; k = __builtin_va_arg(ap, const char *)) {
         const char *v = __builtin_va_arg(ap, const char *);
