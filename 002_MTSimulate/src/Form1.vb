@@ -56,7 +56,7 @@ Public Class Form1
 
         Dim bResult As Integer
         Dim str As String
-        Dim nValue As Short
+        Dim nValue As Double
 
         'Check invalid input
         str = TextBox_CPU.Text

@@ -79,6 +79,7 @@ Public Class Form1Tests
     <InlineData("4a", "0", "Input numerical value")>
     <InlineData("0", "-1", "Input numerical value")>
     <InlineData("256", "0", "Input from 1 to 255")>
+    <InlineData("99999", "0", "Input from 1 to 255")>
     Public Sub InputChecksShowTheirBoxes(cpu As String, mb As String, message As String)
         Open()
         Ctl(Of TextBox)("TextBox_CPU").Text = cpu
