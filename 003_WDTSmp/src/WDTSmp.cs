@@ -82,11 +82,10 @@ namespace WDTSmp
                 }
                 return;
             }
-            // Convert.ToInt32 throws on text that is not a whole number in Int32 range, and
-            // nothing here catches it. tickcount holds the timeout first and is reused for the
-            // tick count, so it must be stored in WDT before that reuse.
-            tickcount = System.Convert.ToInt32(Item);
-            if (tickcount < 1 || tickcount > 255)
+            // Text that is not a whole number in Int32 range fails the parse and gets the range
+            // message. tickcount holds the timeout first and is reused for the tick count, so it
+            // must be stored in WDT before that reuse.
+            if (!int.TryParse(Item, out tickcount) || tickcount < 1 || tickcount > 255)
             {
                 if (g_OSLang != "ja-JP")
                 {
@@ -114,8 +113,7 @@ namespace WDTSmp
                 }
                 return;
             }
-            tickval = System.Convert.ToInt32(Item);
-            if (tickval < 0)
+            if (!int.TryParse(Item, out tickval) || tickval < 0)
             {
                 if (g_OSLang != "ja-JP")
                 {
@@ -142,8 +140,7 @@ namespace WDTSmp
                 }
                 return;
             }
-            tickcount = System.Convert.ToInt32(Item);
-            if (tickcount < 0)
+            if (!int.TryParse(Item, out tickcount) || tickcount < 0)
             {
                 if (g_OSLang != "ja-JP")
                 {

@@ -52,7 +52,7 @@ Partial Friend Class form1
 		If szStr = "" Then
 			EDIT_RETURN.Text = "チック間隔値を入力してください"
 			Exit Sub
-		ElseIf Not IsNumeric_Renamed(szStr) Then
+		ElseIf Not IsNumeric_Renamed(szStr) Or Val(szStr) > Integer.MaxValue Then
 			EDIT_RETURN.Text = "チック間隔値は正数値を入力してください"
 			Exit Sub
 		End If
@@ -63,7 +63,7 @@ Partial Friend Class form1
 		If szStr = "" Then
 			EDIT_RETURN.Text = "チック回数を入力してください"
 			Exit Sub
-		ElseIf Not IsNumeric_Renamed(szStr) Then
+		ElseIf Not IsNumeric_Renamed(szStr) Or Val(szStr) > Integer.MaxValue Then
 			EDIT_RETURN.Text = "チック回数は正数値を入力してください"
 			Exit Sub
 		End If

@@ -139,10 +139,12 @@ namespace WDTSmp
         [InlineData("", "100", "0", "WDT_RESET", "Input timeout value")]
         [InlineData("0", "100", "0", "WDT_RESET", "Input timeout value from 1 to 255")]
         [InlineData("256", "100", "0", "WDT_RESET", "Input timeout value from 1 to 255")]
+        [InlineData("1a", "100", "0", "WDT_RESET", "Input timeout value from 1 to 255")]
         [InlineData("5", "", "0", "WDT_RESET", "Input tick interval value")]
         [InlineData("5", "-1", "0", "WDT_RESET", "Input tick interval\u3000positive value")]
         [InlineData("5", "100", "", "WDT_RESET", "Input Tick count value")]
         [InlineData("5", "100", "-1", "WDT_RESET", "Input Tick count positive value")]
+        [InlineData("5", "100", "99999999999", "WDT_RESET", "Input Tick count positive value")]
         [InlineData("5", "100", "0", "", "Specify operation when timeup")]
         public void InputChecks(string timeout, string interval, string count, string mode, string message)
         {

@@ -107,6 +107,7 @@ Public Class Form1Tests
     <InlineData("256", "100", "0", "WDT_RESET", "タイムアウト値は1～255の範囲で設定してください")>
     <InlineData("5", "", "0", "WDT_RESET", "チック間隔値を入力してください")>
     <InlineData("5", "-100", "0", "WDT_RESET", "チック間隔値は正数値を入力してください")>
+    <InlineData("5", "99999999999", "0", "WDT_RESET", "チック間隔値は正数値を入力してください")>
     <InlineData("5", "100", "", "WDT_RESET", "チック回数を入力してください")>
     <InlineData("5", "100", "-1", "WDT_RESET", "チック回数は正数値を入力してください")>
     <InlineData("5", "100", "0", "", "モードを指定してください")>
