@@ -115,11 +115,11 @@ namespace MTDLLCs
                     {
                         case "DO":
                             // The argument is parsed as hex without a prefix. "FF" gives 255 and
-                            // "0f" gives 15. Text that is not hex throws FormatException, and a
-                            // value above FF, such as "1FF", throws OverflowException. Neither
-                            // exception is caught here, so the program ends before MT_Close is
-                            // reached.
-                            byte val2 = Convert.ToByte(args[1], 16);
+                            // "0f" gives 15. Text that is not hex, or a value above FF such as
+                            // "1FF", prints "Not supported option", and MT_Close is still reached.
+                            byte val2;
+                            try { val2 = Convert.ToByte(args[1], 16); }
+                            catch (Exception) { Console.WriteLine("Not supported option"); break; }
                             // The whole output byte is written in one call. Every output bit is
                             // set to the value in val2, not just the bits named on the command
                             // line.
@@ -136,8 +136,10 @@ namespace MTDLLCs
                             break;
                         case "RS485":
                             // The argument is parsed the same way as for DO, with the same
-                            // exceptions for bad or oversized hex.
-                            byte val = Convert.ToByte(args[1], 16);
+                            // message for bad or oversized hex.
+                            byte val;
+                            try { val = Convert.ToByte(args[1], 16); }
+                            catch (Exception) { Console.WriteLine("Not supported option"); break; }
                             // The control mode is applied first and read back only if that
                             // succeeds. This way the printed line shows what the driver now
                             // reports, not just what was requested.
