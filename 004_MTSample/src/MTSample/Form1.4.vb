@@ -120,14 +120,14 @@ Partial Friend Class Form1
 			' means the upper threshold was crossed. Any other WParam still shows a message box,
 			' with empty text.
 			If m.WParam.ToInt32 = 0 Then
-				msg = "Thermister Temperature" & "\n"
+				msg = "Thermister Temperature" & Chr(13)
 				If Int(m.LParam.ToInt32 / &H80) <> 0 Then
                     msg = msg & "Over the upper threshold"
                 Else
                     msg = msg & "Under the lower threshold"
                 End If
             ElseIf m.WParam.ToInt32 = 1 Then
-				msg = "DC Input Voltage" & "\n"
+				msg = "DC Input Voltage" & Chr(13)
                 If Int(m.LParam.ToInt32 / &H80) <> 0 Then
                     msg = msg & "Over the upper threshold"
                 Else
@@ -524,7 +524,7 @@ Partial Friend Class Form1
 		Dim it As Short
 		Dim j As Short
 		Dim item As System.Windows.Forms.ListViewItem
-		Dim lLogVal As Short
+		Dim lLogVal As Integer
 		Dim strhex As String
 		Dim lLogTime As Integer
 		Dim pLog As Byte
@@ -532,7 +532,6 @@ Partial Friend Class Form1
 		Dim strNo As String
 		Dim EvtMsg As String
 		
-		EvtMsg = Nothing
 		LOG_LIST.Items.Clear()
 		' Each log record is 8 bytes: byte 0 holds the event type in its high nibble, bytes 1 to 4
 		' a big-endian time, and bytes 5 and 6 a big-endian value. The upper bound is rounded to
@@ -540,6 +539,7 @@ Partial Friend Class Form1
 		' last one reaches index 254.
 		For it = 0 To (pucSize / 8 - 1)
 			lLogTime = 0
+			EvtMsg = Nothing
 			strNo = CStr(it + 1)
 			strhex = "&H"
 			' Each time byte is padded to two hex digits so that Val parses the whole string as
@@ -587,9 +587,9 @@ Partial Friend Class Form1
 
     End Function
     ''' <summary>
-    ''' Math.Abs makes a negative count shift left as well. The product must fit in a Short.
+    ''' Math.Abs makes a negative count shift left as well. The product must fit in an Integer.
     ''' </summary>
-    Private Function LShift(ByVal Val_Renamed As Short, ByVal BitNum As Short) As Short
+    Private Function LShift(ByVal Val_Renamed As Short, ByVal BitNum As Short) As Integer
         LShift = Val_Renamed * 2 ^ (Math.Abs(BitNum))
     End Function
 	''' <summary>

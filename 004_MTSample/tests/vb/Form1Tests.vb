@@ -10,7 +10,7 @@ Namespace MTSample
             IO.File.WriteAllText(board, String.Join(vbLf, "CPU=45", "MB=38", "FAN1=2400", "FAN2=2300", "V33=3312",
                 "V5=5040", "V5SB=5020", "V1_5=1510", "SLED=3", "L1=1", "L2=9", "SW=0x01", "THERM1=2534",
                 "THERM2=-150", "THERM3=2480", "DCIN=12000", "SYSERR=0x03",
-                "EEPLOG=20 00 01 E2 40 2E E0 00 40 00 01 E2 50 00 00 00 50 00 00 00 00 00 00 00", "") & vbLf)
+                "EEPLOG=20 00 01 E2 40 2E E0 00 40 00 01 E2 50 00 00 00 50 00 00 00 00 00 00 00 20 00 00 00 01 C3 50 00 FF FF FF FF FF FF FF FF", "") & vbLf)
             Environment.SetEnvironmentVariable("MTDLL_BOARD", board)
             form = New Form1()
             form.Show()
@@ -84,7 +84,8 @@ Namespace MTSample
         Public Sub EepromLogRecordsAreDecoded()
             form.BTN_GET_LOG.PerformClick()
             Dim rows = form.LOG_LIST.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray()
-            Assert.Equal({"1|123456|DCINV Error : 12", "2|123472|Heater ON Error", "3|N/A|Heater OFF Error"}, rows)
+            ' A value of &H8000 or more still fits, and an unused record of &HFF bytes has no event text.
+            Assert.Equal({"1|123456|DCINV Error : 12", "2|123472|Heater ON Error", "3|N/A|Heater OFF Error", "4|1|DCINV Error : 50", "5|-1|"}, rows)
         End Sub
 
         Private Sub StartMonitoring(cpuTh1 As String, Optional fan2Th As String = "1100")
@@ -130,8 +131,8 @@ Namespace MTSample
         End Sub
 
         <Theory>
-        <InlineData(True, "20", "0", "Thermister Temperature\nOver the upper threshold")>
-        <InlineData(False, "20000", "13000", "DC Input Voltage\nUnder the lower threshold")>
+        <InlineData(True, "20", "0", "Thermister Temperature" & vbCr & "Over the upper threshold")>
+        <InlineData(False, "20000", "13000", "DC Input Voltage" & vbCr & "Under the lower threshold")>
         Public Sub DeviceEventsEndInWndProcsMessage(therm As Boolean, upper As String, lower As String, message As String)
             form.CHK_THERM.Checked = therm
             form.CHK_EVTDCIN.Checked = Not therm
