@@ -98,8 +98,8 @@ public struct FANSPEED
         }
 
     /// <summary>
-    /// No MarshalAs here. Each Boolean goes as a 4-byte Win32 BOOL, and each Char as one byte under
-    /// the default Ansi character set.
+    /// No MarshalAs on the scalar fields. Each Boolean goes as a 4-byte Win32 BOOL, and each Char as
+    /// one byte under the default Ansi character set. nReserve is copied inline as 15 UInt32.
     /// </summary>
     public struct EVTPARAM
         {
@@ -117,6 +117,7 @@ public struct FANSPEED
             public System.UInt32 uiEvtMsg;		/* Windows Message */
             public System.Boolean bEventLog;		/* Event Log Eable=1/Disable=0 */
             public System.Int32 hEvt;			/* Event Handle */
+            [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst = 15)]
             public System.UInt32[] nReserve;		/* Reserved Area */
         }
 

@@ -216,7 +216,7 @@ public struct EVTPARAM
     public UInt32 uiEvtMsg;                 // イベント時のウィンドウメッセージ
     public bool bEventLog;                          // ログ出力有効フラグ
     public Int32 hEvt;                      // イベントハンドル
-    public UInt32[] nReserve;
+    [MarshalAs(UnmanagedType.ByValArray, SizeConst = 15)] public UInt32[] nReserve;
 }
 
 /// <summary>

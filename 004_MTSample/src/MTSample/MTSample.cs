@@ -37,6 +37,8 @@ public class MTSample : Form {
     }
 
     private void BTN_OPEN_Click(object sender, EventArgs e) {
+        // A device already open stays open, so its handle is never lost.
+        if (m_hMT != 0) return;
         m_hMT = mtdll_lib.Open();
         if (m_hMT != 0) {
             STC_RETURN.Text = "Function : MT_Open - TRUE";
@@ -269,8 +271,8 @@ public class MTSample : Form {
             }
 
             if (CHK_STATUS_MSG.Checked == true) {
-                // If this is unchecked, 0 is passed and the live CPU and MB labels are not updated
-                // by messages.
+                // If this is unchecked, 0 is passed and the live CPU, MB and fan labels are not
+                // updated by messages.
                 MonitorParam.uiMessStatus = WM_AGENT_TEMP_FANSPEED;
             } else {
                 MonitorParam.uiMessStatus = 0;
@@ -300,9 +302,12 @@ public class MTSample : Form {
                 int iCPUTemp = m.WParam.ToInt32() & 0xFF;
                 // CPU temperature is in the low byte of WParam and the board temperature in the
                 // next byte. For example, 0x3C2D gives CPU 45 and MB 60. Higher bits are ignored.
+                // Fan 1 is in the low word of LParam and fan 2 in the high word.
                 int iMBTemp = (m.WParam.ToInt32() & 0xFF00) >> 0x08;
                 STC_MON_CPU.Text = iCPUTemp.ToString();
                 STC_MON_MB.Text = iMBTemp.ToString();
+                STC_MON_FAN1.Text = (m.LParam.ToInt32() & 0xFFFF).ToString();
+                STC_MON_FAN2.Text = ((m.LParam.ToInt32() >> 16) & 0xFFFF).ToString();
                 break;
             case (WM_AGENT_MSG):
                 // The threshold bits 0x01 to 0x20 are tested in order, so only the first set bit

@@ -67,6 +67,13 @@ namespace MTSample
         }
 
         [Fact]
+        public void EventParametersMarshalWithTheirReservedWordsInline()
+        {
+            // 36 bytes of fields, then the 15 reserved words.
+            Assert.Equal(96, System.Runtime.InteropServices.Marshal.SizeOf(typeof(EVTPARAM)));
+        }
+
+        [Fact]
         public void TemperatureAndFans()
         {
             Click("BTN_GET_TMP");
