@@ -24,6 +24,10 @@ using System;
         SEEK_TIME_PERFORMANCE = 0x00001000,
         SPIN_RETRY_COUNT = 0x00002000,
 
+        /// <summary>
+        /// The SLED values are display modes, not bit flags, so compare them for equality and do not OR
+        /// them.
+        /// </summary>
         SLED_ON = 0xFF,
         SLED_OFF = 0x00,
         SLED_BLINK1 = 0x01,
