@@ -60,12 +60,12 @@ Partial Friend Class Form1
 		' MT_SetDevEvent. In the status message, WParam carries the CPU temperature in its low
 		' byte and the board temperature in the next byte. LParam carries fan 1 in its low word
 		' and fan 2 in its high word. Example: WParam &H2D32 shows CPU 50 and MB 45.
-		If m.Msg = (&H40A) Then
+		If m.Msg = WM_RECV_STAT Then
 			STC_MON_CPU.Text = CStr(m.WParam.ToInt32 And &HFF)
 			STC_MON_MB.Text = CStr(Int(m.WParam.ToInt32 / &H100) And &HFF)
 			STC_MON_FAN1.Text = CStr(m.LParam.ToInt32 And &HFFFF)
 			STC_MON_FAN2.Text = CStr(Int(m.LParam.ToInt32 / &H10000) And &HFFFF)
-		ElseIf m.Msg = (&H40B) Then
+		ElseIf m.Msg = WM_RECV_ERR Then
 			' When this box is unchecked, the alert is dropped without any output.
 			If CHK_MSGDLG.CheckState Then
 				' Bits 0 to 5 are independent alerts and are appended in turn. If bit 0 is clear,
@@ -115,7 +115,7 @@ Partial Friend Class Form1
 				End If
 				MsgBox(msg)
 			End If
-		ElseIf m.Msg = (&H40C) Then
+		ElseIf m.Msg = WM_RECV_EVT Then
 			' WParam 0 is a thermistor event and 1 is a DC input event. An LParam of &H80 or more
 			' means the upper threshold was crossed. Any other WParam still shows a message box,
 			' with empty text.
@@ -258,41 +258,41 @@ Partial Friend Class Form1
 		If nRet Then
 			STC_RETURN.Text = "Function : MT_GetLEDStatus - TRUE"
 			' SLED
-			If led.ucSLED = 0 Then
+			If led.ucSLED = SLED_OFF Then
 				STC_SLED.Text = "SLED_OFF"
-			ElseIf led.ucSLED = 255 Then 
+			ElseIf led.ucSLED = SLED_ON Then 
 				STC_SLED.Text = "SLED_ON"
-			ElseIf led.ucSLED = 1 Then 
+			ElseIf led.ucSLED = SLED_BLINK1 Then 
 				STC_SLED.Text = "SLED_BLINK1"
-			ElseIf led.ucSLED = 2 Then 
+			ElseIf led.ucSLED = SLED_BLINK2 Then 
 				STC_SLED.Text = "SLED_BLINK2"
-			ElseIf led.ucSLED = 3 Then 
+			ElseIf led.ucSLED = SLED_GREEN Then 
 				STC_SLED.Text = "SLED_GREEN"
-			ElseIf led.ucSLED = 4 Then 
+			ElseIf led.ucSLED = SLED_RED Then 
 				STC_SLED.Text = "SLED_RED"
 			Else
 				STC_SLED.Text = "SLED:---"
 			End If
 			' L1
-			If led.ucL1 = 255 Then
+			If led.ucL1 = SLED_ON Then
 				STC_LED1.Text = "L1:SLED_ON"
-			ElseIf led.ucL1 = 0 Then 
+			ElseIf led.ucL1 = SLED_OFF Then 
 				STC_LED1.Text = "L1:SLED_OFF"
-			ElseIf led.ucL1 = 1 Then 
+			ElseIf led.ucL1 = SLED_BLINK1 Then 
 				STC_LED1.Text = "L1:SLED_BLINK1"
-			ElseIf led.ucL1 = 2 Then 
+			ElseIf led.ucL1 = SLED_BLINK2 Then 
 				STC_LED1.Text = "L1:SLED_BLINK2"
 			Else
 				STC_LED1.Text = "L1:---"
 			End If
 			' L2
-			If led.ucL2 = 255 Then
+			If led.ucL2 = SLED_ON Then
 				STC_LED2.Text = "L2:SLED_ON"
-			ElseIf led.ucL2 = 0 Then 
+			ElseIf led.ucL2 = SLED_OFF Then 
 				STC_LED2.Text = "L2:SLED_OFF"
-			ElseIf led.ucL2 = 1 Then 
+			ElseIf led.ucL2 = SLED_BLINK1 Then 
 				STC_LED2.Text = "L2:SLED_BLINK1"
-			ElseIf led.ucL2 = 2 Then 
+			ElseIf led.ucL2 = SLED_BLINK2 Then 
 				STC_LED2.Text = "L2:SLED_BLINK2"
 			Else
 				STC_LED2.Text = "L2:---"
@@ -310,34 +310,34 @@ Partial Friend Class Form1
 		' The combo text must match an entry exactly. If none matches, led keeps whatever the last
 		' get or set left in it, and those values are sent.
 		If COMBO_LED.Text = "SLED_OFF" Then
-			led.ucSLED = 0
-			led.ucL1 = 0
-			led.ucL2 = 0
+			led.ucSLED = SLED_OFF
+			led.ucL1 = SLED_OFF
+			led.ucL2 = SLED_OFF
 		End If
 		If COMBO_LED.Text = "SLED_ON" Then
-			led.ucSLED = 255
-			led.ucL1 = 255
-			led.ucL2 = 255
+			led.ucSLED = SLED_ON
+			led.ucL1 = SLED_ON
+			led.ucL2 = SLED_ON
 		End If
 		If COMBO_LED.Text = "SLED_BLINK1" Then
-			led.ucSLED = 1
-			led.ucL1 = 1
-			led.ucL2 = 1
+			led.ucSLED = SLED_BLINK1
+			led.ucL1 = SLED_BLINK1
+			led.ucL2 = SLED_BLINK1
 		End If
 		If COMBO_LED.Text = "SLED_BLINK2" Then
-			led.ucSLED = 2
-			led.ucL1 = 2
-			led.ucL2 = 2
+			led.ucSLED = SLED_BLINK2
+			led.ucL1 = SLED_BLINK2
+			led.ucL2 = SLED_BLINK2
 		End If
 		If COMBO_LED.Text = "SLED_GREEN" Then
-			led.ucSLED = 3
-			led.ucL1 = 4
-			led.ucL2 = 4
+			led.ucSLED = SLED_GREEN
+			led.ucL1 = SLED_RED
+			led.ucL2 = SLED_RED
 		End If
 		If COMBO_LED.Text = "SLED_RED" Then
-			led.ucSLED = 4
-			led.ucL1 = 4
-			led.ucL2 = 4
+			led.ucSLED = SLED_RED
+			led.ucL1 = SLED_RED
+			led.ucL2 = SLED_RED
 		End If
 		nRet = CInt(MT_SetLEDStatus(g_hMT, led, 0))
 		
@@ -363,8 +363,8 @@ Partial Friend Class Form1
 		mon.lScanIntervalSMART = CInt(Val(EDIT_SMTSCAN.Text))
 		mon.hWnd = g_hWnd
 		' These are the message numbers WndProc decodes.
-		mon.uiMessStatus = &H40A
-		mon.uiMess = &H40B
+		mon.uiMessStatus = WM_RECV_STAT
+		mon.uiMess = WM_RECV_ERR
 		If CHK_LOG.CheckState Then
 			mon.bEventLog = True
 		Else
@@ -459,8 +459,8 @@ Partial Friend Class Form1
 		End If
 		If CHK_EVTMSG.CheckState Then
 			Evt.hWnd = CInt(g_hWnd)
-			' Must match the &H40C branch in WndProc.
-			Evt.uiEvtMsg = &H40C
+			' Must match the WM_RECV_EVT branch in WndProc.
+			Evt.uiEvtMsg = WM_RECV_EVT
 		Else
 			Evt.hWnd = 0
 			Evt.uiEvtMsg = 0
