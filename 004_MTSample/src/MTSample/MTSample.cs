@@ -29,8 +29,8 @@ public class MTSample : Form {
     /// These message ids are above WM_USER (1024), so they don't collide with system messages. They
     /// must match both what is given to MonitorEx_Start and the cases in WndProc.
     /// </summary>
-    const int WM_AGENT_TEMP_FANSPEED = 1034;
-    const int WM_AGENT_MSG = 1035;
+    const int WM_AGENT_TEMP_FANSPEED = Define.WM_RECV_STAT;
+    const int WM_AGENT_MSG = Define.WM_RECV_ERR;
 
     public MTSample() {
         InitializeComponent();
@@ -313,40 +313,40 @@ public class MTSample : Form {
                 // The threshold bits 0x01 to 0x20 are tested in order, so only the first set bit
                 // shows a box. SMART boxes appear only when 0x40 is set and none of those lower
                 // bits are.
-                if ((m.WParam.ToInt32() & 0x00000001) == 0x00000001) {
+                if ((m.WParam.ToInt32() & Define.CPU_TH1) == Define.CPU_TH1) {
                     MessageBox.Show("CPU temp is over th1.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
-                } else if ((m.WParam.ToInt32() & 0x00000002) == 0x00000002) {
+                } else if ((m.WParam.ToInt32() & Define.CPU_TH2) == Define.CPU_TH2) {
                     MessageBox.Show("CPU temp is over th2.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
-                } else if ((m.WParam.ToInt32() & 0x00000004) == 0x00000004) {
+                } else if ((m.WParam.ToInt32() & Define.MB_TH1) == Define.MB_TH1) {
                     MessageBox.Show("MB temp is over th1.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
-                } else if ((m.WParam.ToInt32() & 0x00000008) == 0x00000008) {
+                } else if ((m.WParam.ToInt32() & Define.MB_TH2) == Define.MB_TH2) {
                     MessageBox.Show("MB temp is over th2.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
-                } else if ((m.WParam.ToInt32() & 0x00000010) == 0x00000010) {
+                } else if ((m.WParam.ToInt32() & Define.FAN1_TH) == Define.FAN1_TH) {
                     MessageBox.Show("Fan1 speed is under th.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
-                } else if ((m.WParam.ToInt32() & 0x00000020) == 0x00000020) {
+                } else if ((m.WParam.ToInt32() & Define.FAN2_TH) == Define.FAN2_TH) {
                     MessageBox.Show("Fan2 speed is under th.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
-                } else if ((m.WParam.ToInt32() & 0x00000040) == 0x00000040) {
+                } else if ((m.WParam.ToInt32() & Define.SMART_TH) == Define.SMART_TH) {
                     // Each SMART attribute bit from 0x80 to 0x2000 is tested on its own, so one
                     // message can open several boxes in turn.
-                    if ((m.WParam.ToInt32() & 0x00000080) == 0x00000080) {
+                    if ((m.WParam.ToInt32() & Define.RAW_READ_ERROR_RATE) == Define.RAW_READ_ERROR_RATE) {
                         MessageBox.Show("SMART undr threshold. attribute name: Raw Read Error Rate.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
                     }
-                    if ((m.WParam.ToInt32() & 0x00000100) == 0x00000100) {
+                    if ((m.WParam.ToInt32() & Define.THROUGHPUT_PERFORMANCE) == Define.THROUGHPUT_PERFORMANCE) {
                         MessageBox.Show("SMART undr threshold.attribute name: Throughput Performance.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
                     }
-                    if ((m.WParam.ToInt32() & 0x00000200) == 0x00000200) {
+                    if ((m.WParam.ToInt32() & Define.SPIN_UP_TIME) == Define.SPIN_UP_TIME) {
                         MessageBox.Show("SMART undr threshold.attribute name: Spin uo time.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
                     }
-                    if ((m.WParam.ToInt32() & 0x00000400) == 0x00000400) {
+                    if ((m.WParam.ToInt32() & Define.REALLOCATED_SECTOR_COUNT) == Define.REALLOCATED_SECTOR_COUNT) {
                         MessageBox.Show("SMART undr threshold.attribute name: Rellocated sector count.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
                     }
-                    if ((m.WParam.ToInt32() & 0x00000800) == 0x00000800) {
+                    if ((m.WParam.ToInt32() & Define.SEEK_ERROR_RATE) == Define.SEEK_ERROR_RATE) {
                         MessageBox.Show("SMART undr threshold.attribute name: Seek error rate.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
                     }
-                    if ((m.WParam.ToInt32() & 0x00001000) == 0x00001000) {
+                    if ((m.WParam.ToInt32() & Define.SEEK_TIME_PERFORMANCE) == Define.SEEK_TIME_PERFORMANCE) {
                         MessageBox.Show("SMART undr threshold.attribute name: Seek time performance.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
                     }
-                    if ((m.WParam.ToInt32() & 0x00002000) == 0x00002000) {
+                    if ((m.WParam.ToInt32() & Define.SPIN_RETRY_COUNT) == Define.SPIN_RETRY_COUNT) {
                         MessageBox.Show("SMART undr threshold.attribute name: Spin retry count.\n", "Alarm", MessageBoxButtons.OK, MessageBoxIcon.Hand);
                     }
                 }
