@@ -12,7 +12,7 @@ Public Class Form1
 
 
     ' Function to check input string is numeric or not
-    Private Function IsNumeric_Renamed(ByVal szStr As String) As Boolean
+    Private Function IsDigits(ByVal szStr As String) As Boolean
         Dim i As Integer
 
         ' Check whether empty string
@@ -63,7 +63,7 @@ Public Class Form1
         If (str = "") Then
             MsgBox("Input CPU temp value")
             Exit Sub
-        ElseIf (Not (IsNumeric_Renamed(str))) Then
+        ElseIf (Not (IsDigits(str))) Then
             MsgBox("Input numerical value")
             Exit Sub
         End If
@@ -79,7 +79,7 @@ Public Class Form1
         If (str = "") Then
             MsgBox("Input MB temp value")
             Exit Sub
-        ElseIf (Not (IsNumeric_Renamed(str))) Then
+        ElseIf (Not (IsDigits(str))) Then
             MsgBox("Input numerical value")
             Exit Sub
         End If

@@ -19,7 +19,7 @@ Module Module1
     Public Const WDT_NONE As Short = &HFF
 
 
-    Declare Function MT_Open Lib "MTDLL.DLL" (ByRef pv_Renamed As Integer) As Integer
+    Declare Function MT_Open Lib "MTDLL.DLL" (ByRef pv As Integer) As Integer
     Declare Function MT_Close Lib "MTDLL.DLL" (ByVal hMT As Integer) As Boolean
     Declare Function MT_SetWDT Lib "MTDLL.DLL" (ByVal hMT As Integer, ByRef pwdt As WDTVAL) As Boolean
 

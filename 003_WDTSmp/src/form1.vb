@@ -38,7 +38,7 @@ Partial Friend Class form1
 		If szStr = "" Then
 			EDIT_RETURN.Text = "タイムアウト値を入力してください"
 			Exit Sub
-		ElseIf Not IsNumeric_Renamed(szStr) Then
+		ElseIf Not IsDigits(szStr) Then
 			EDIT_RETURN.Text = "タイムアウト値は数値を入力してください"
 			Exit Sub
 		ElseIf Val(szStr) < 1 Or Val(szStr) > 255 Then
@@ -52,7 +52,7 @@ Partial Friend Class form1
 		If szStr = "" Then
 			EDIT_RETURN.Text = "チック間隔値を入力してください"
 			Exit Sub
-		ElseIf Not IsNumeric_Renamed(szStr) Or Val(szStr) > Integer.MaxValue Then
+		ElseIf Not IsDigits(szStr) Or Val(szStr) > Integer.MaxValue Then
 			EDIT_RETURN.Text = "チック間隔値は正数値を入力してください"
 			Exit Sub
 		End If
@@ -63,7 +63,7 @@ Partial Friend Class form1
 		If szStr = "" Then
 			EDIT_RETURN.Text = "チック回数を入力してください"
 			Exit Sub
-		ElseIf Not IsNumeric_Renamed(szStr) Or Val(szStr) > Integer.MaxValue Then
+		ElseIf Not IsDigits(szStr) Or Val(szStr) > Integer.MaxValue Then
 			EDIT_RETURN.Text = "チック回数は正数値を入力してください"
 			Exit Sub
 		End If
@@ -145,13 +145,13 @@ Partial Friend Class form1
 	''' Only the ASCII digits 0-9 pass, so signs, spaces and decimal points fail. An empty string
 	''' returns False.
 	''' </summary>
-	Private Function IsNumeric_Renamed(ByVal szStr As String) As Boolean
+	Private Function IsDigits(ByVal szStr As String) As Boolean
 		Dim nIdx As Integer
 		Dim nLen As Integer
 		Dim szCheck As String
 		
 		If Len(szStr) = 0 Then
-			IsNumeric_Renamed = False
+			IsDigits = False
 		Else
 			nLen = Len(szStr)
 			For nIdx = 1 To nLen
@@ -161,7 +161,7 @@ Partial Friend Class form1
 					Exit Function
 				End If
 			Next nIdx
-			IsNumeric_Renamed = True
+			IsDigits = True
 		End If
 	End Function
 End Class

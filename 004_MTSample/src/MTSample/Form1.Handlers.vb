@@ -589,14 +589,14 @@ Partial Friend Class Form1
     ''' <summary>
     ''' Math.Abs makes a negative count shift left as well. The product must fit in an Integer.
     ''' </summary>
-    Private Function LShift(ByVal Val_Renamed As Short, ByVal BitNum As Short) As Integer
-        LShift = Val_Renamed * 2 ^ (Math.Abs(BitNum))
+    Private Function LShift(ByVal Value As Short, ByVal BitNum As Short) As Integer
+        LShift = Value * 2 ^ (Math.Abs(BitNum))
     End Function
 	''' <summary>
 	''' Int floors the quotient, so for non-negative values this matches a right shift.
 	''' </summary>
-	Private Function RShift(ByVal Val_Renamed As Short, ByVal BitNum As Short) As Short
-		RShift = Int(Val_Renamed / 2 ^ (Math.Abs(BitNum)))
+	Private Function RShift(ByVal Value As Short, ByVal BitNum As Short) As Short
+		RShift = Int(Value / 2 ^ (Math.Abs(BitNum)))
 	End Function
 End Class
 End Namespace

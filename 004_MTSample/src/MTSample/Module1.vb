@@ -211,15 +211,15 @@ Module Module1
     ''' <summary>
     ''' Declare functions returning Boolean read a 4-byte BOOL, where any nonzero value is True.
     ''' </summary>
-    Declare Function MT_Open Lib "MTDll.DLL" (ByRef pv_Renamed As Integer) As Integer
+    Declare Function MT_Open Lib "MTDll.DLL" (ByRef pv As Integer) As Integer
     Declare Function MT_Close Lib "MTDll.DLL" (ByVal hMT As Integer) As Boolean
     Declare Function MT_GetTemp Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef ptemp As TEMPVAL) As Boolean
     Declare Function MT_GetFanSpeed Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pfan As FANSPEED) As Boolean
     Declare Function MT_GetVoltage Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pvol As VOLTAGE) As Boolean
-    Declare Function MT_GetVoltageEx Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pvolex As VOLTAGEEX, ByRef pv_Renamed As Integer) As Boolean
-    Declare Function MT_GetLEDStatus Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pled As LEDSTATUS, ByRef pv_Renamed As Integer) As Boolean
-    Declare Function MT_SetLEDStatus Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pled As LEDSTATUS, ByRef pv_Renamed As Integer) As Boolean
-    Declare Function MT_StartMonitoringEx Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pmon As MONITORPARAM, ByRef pv_Renamed As Integer) As Boolean
+    Declare Function MT_GetVoltageEx Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pvolex As VOLTAGEEX, ByRef pv As Integer) As Boolean
+    Declare Function MT_GetLEDStatus Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pled As LEDSTATUS, ByRef pv As Integer) As Boolean
+    Declare Function MT_SetLEDStatus Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pled As LEDSTATUS, ByRef pv As Integer) As Boolean
+    Declare Function MT_StartMonitoringEx Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pmon As MONITORPARAM, ByRef pv As Integer) As Boolean
     Declare Function MT_StopMonitoring Lib "MTDll.DLL" (ByVal hMT As Integer) As Boolean
     Declare Function MT_GetStatus Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pMTStatus As MTSTATUS) As Boolean
     ''' <summary>
@@ -240,17 +240,17 @@ Module Module1
     ''' </summary>
     Declare Function MT_SetWDTMode Lib "MTDLL.DLL" (ByVal hMT As Integer, ByVal ucMode As Byte) As Boolean
 
-    Declare Function MT_GetSwitchStatus Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pSwitchStatus As SwitchStatus, ByRef pv_Renamed As Integer) As Boolean
+    Declare Function MT_GetSwitchStatus Lib "MTDll.DLL" (ByVal hMT As Integer, ByRef pSwitchStatus As SwitchStatus, ByRef pv As Integer) As Boolean
 
     'Control Dio status  
     Declare Function MT_GetDio Lib "MTDLL.DLL" (ByVal hMT As Integer, ByRef pucDIPort As Byte) As Boolean
     Declare Function MT_SetDio Lib "MTDLL.DLL" (ByVal hMT As Integer, ByVal ucDOPort As Byte) As Boolean
-    Declare Function MT_GetDIODirection Lib "MTDLL.DLL" (ByVal hMT As Integer, ByRef pucDIODirection As Byte, ByRef pv_Renamed As Integer) As Boolean
-    Declare Function MT_SetDIODirection Lib "MTDLL.DLL" (ByVal hMT As Integer, ByVal ucDIODirection As Byte, ByRef pv_Renamed As Integer) As Boolean
+    Declare Function MT_GetDIODirection Lib "MTDLL.DLL" (ByVal hMT As Integer, ByRef pucDIODirection As Byte, ByRef pv As Integer) As Boolean
+    Declare Function MT_SetDIODirection Lib "MTDLL.DLL" (ByVal hMT As Integer, ByVal ucDIODirection As Byte, ByRef pv As Integer) As Boolean
 
     'Control RS485 mode 
     Declare Function MT_CtrlRS485 Lib "MTDLL.DLL" (ByVal hMT As Integer, ByVal ucCtrl As Byte) As Boolean
-    Declare Function MT_GetRS485Info Lib "MTDLL.DLL" (ByVal hMT As Integer, ByRef pucMode As Byte, ByRef pucCtrl As Byte, ByRef pv_Renamed As Integer) As Boolean
+    Declare Function MT_GetRS485Info Lib "MTDLL.DLL" (ByVal hMT As Integer, ByRef pucMode As Byte, ByRef pucCtrl As Byte, ByRef pv As Integer) As Boolean
 
     Declare Function MT_GetThermTemp Lib "MTDll.DLL" (ByRef ptherm As THERMTEMPVAL) As Boolean
     Declare Function MT_GetDCInputVoltage Lib "MTDll.DLL" (ByRef pwVolt As Short) As Boolean
