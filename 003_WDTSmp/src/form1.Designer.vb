@@ -38,7 +38,7 @@ Partial Class form1
 	Public WithEvents EDIT_TIMEOUT As System.Windows.Forms.TextBox
 	Public WithEvents Label7 As System.Windows.Forms.Label
 	Public WithEvents Label1 As System.Windows.Forms.Label
-	Public WithEvents ta As System.Windows.Forms.GroupBox
+	Public WithEvents Frame_TIMEOUT As System.Windows.Forms.GroupBox
 	Public WithEvents Label6 As System.Windows.Forms.Label
 	'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
 	'Windows フォーム デザイナを使用して変更できます。
@@ -62,7 +62,7 @@ Partial Class form1
 		Me.EDIT_TICKINT = New System.Windows.Forms.TextBox
 		Me.Label4 = New System.Windows.Forms.Label
 		Me.Label2 = New System.Windows.Forms.Label
-		Me.ta = New System.Windows.Forms.GroupBox
+		Me.Frame_TIMEOUT = New System.Windows.Forms.GroupBox
 		Me.EDIT_TIMEOUT = New System.Windows.Forms.TextBox
 		Me.Label7 = New System.Windows.Forms.Label
 		Me.Label1 = New System.Windows.Forms.Label
@@ -70,7 +70,7 @@ Partial Class form1
 		Me.Frame3.SuspendLayout()
 		Me.Frame2.SuspendLayout()
 		Me.Frame1.SuspendLayout()
-		Me.ta.SuspendLayout()
+		Me.Frame_TIMEOUT.SuspendLayout()
 		Me.SuspendLayout()
 		Me.Frame3.BackColor = System.Drawing.SystemColors.Control
 		Me.Frame3.Controls.Add(COMBO_MODE)
@@ -252,20 +252,20 @@ Partial Class form1
 		Me.Label2.TabIndex = 5
 		Me.Label2.Text = "クリア信号の発行間隔を指定します"
 		Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopCenter
-		Me.ta.BackColor = System.Drawing.SystemColors.Control
-		Me.ta.Controls.Add(EDIT_TIMEOUT)
-		Me.ta.Controls.Add(Label7)
-		Me.ta.Controls.Add(Label1)
-		Me.ta.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-		Me.ta.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.ta.Location = New System.Drawing.Point(24, 128)
-		Me.ta.Name = "ta"
-		Me.ta.Padding = New System.Windows.Forms.Padding(0)
-		Me.ta.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.ta.Size = New System.Drawing.Size(289, 89)
-		Me.ta.TabIndex = 0
-		Me.ta.TabStop = False
-		Me.ta.Text = "タイムアウト値"
+		Me.Frame_TIMEOUT.BackColor = System.Drawing.SystemColors.Control
+		Me.Frame_TIMEOUT.Controls.Add(EDIT_TIMEOUT)
+		Me.Frame_TIMEOUT.Controls.Add(Label7)
+		Me.Frame_TIMEOUT.Controls.Add(Label1)
+		Me.Frame_TIMEOUT.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		Me.Frame_TIMEOUT.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.Frame_TIMEOUT.Location = New System.Drawing.Point(24, 128)
+		Me.Frame_TIMEOUT.Name = "Frame_TIMEOUT"
+		Me.Frame_TIMEOUT.Padding = New System.Windows.Forms.Padding(0)
+		Me.Frame_TIMEOUT.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Frame_TIMEOUT.Size = New System.Drawing.Size(289, 89)
+		Me.Frame_TIMEOUT.TabIndex = 0
+		Me.Frame_TIMEOUT.TabStop = False
+		Me.Frame_TIMEOUT.Text = "タイムアウト値"
 		Me.EDIT_TIMEOUT.AcceptsReturn = True
 		Me.EDIT_TIMEOUT.BackColor = System.Drawing.SystemColors.Window
 		Me.EDIT_TIMEOUT.Cursor = System.Windows.Forms.Cursors.IBeam
@@ -319,7 +319,7 @@ Partial Class form1
 		Me.Controls.Add(BTN_WDTSTART)
 		Me.Controls.Add(Frame2)
 		Me.Controls.Add(Frame1)
-		Me.Controls.Add(ta)
+		Me.Controls.Add(Frame_TIMEOUT)
 		Me.Controls.Add(Label6)
 		Me.Cursor = System.Windows.Forms.Cursors.Default
 		Me.Location = New System.Drawing.Point(4, 30)
@@ -329,7 +329,7 @@ Partial Class form1
 		Me.Frame3.ResumeLayout(False)
 		Me.Frame2.ResumeLayout(False)
 		Me.Frame1.ResumeLayout(False)
-		Me.ta.ResumeLayout(False)
+		Me.Frame_TIMEOUT.ResumeLayout(False)
 		Me.ResumeLayout(False)
 
 	End Sub
