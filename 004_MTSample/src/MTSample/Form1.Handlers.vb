@@ -576,12 +576,12 @@ Partial Friend Class Form1
 			If item.SubItems.Count > 1 Then
 				item.SubItems.Item(1).Text = msg
 			Else
-                item.SubItems.Insert(1, New System.Windows.Forms.ListViewItem.ListViewSubItem((Nothing), msg))
+                item.SubItems.Insert(1, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, msg))
             End If
             If item.SubItems.Count > 2 Then
                 item.SubItems.Item(2).Text = EvtMsg
             Else
-                item.SubItems.Insert(2, New System.Windows.Forms.ListViewItem.ListViewSubItem((Nothing), EvtMsg))
+                item.SubItems.Insert(2, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, EvtMsg))
             End If
         Next it
 
