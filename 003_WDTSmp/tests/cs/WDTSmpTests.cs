@@ -116,7 +116,7 @@ namespace WDTSmp
         {
             Open();
             Fill("5", "100", "0");
-            ClickStart(ms => Ctl<Button>("BTN_EXIT").PerformClick());
+            ClickStart(ms => { if (!form.IsDisposed) Ctl<Button>("BTN_EXIT").PerformClick(); });
             Assert.Contains("WDT=stopped", BoardText);
             Assert.False(new MTDLLCs.MTDLL().Wdt_Stop(form.m_hMT));
         }
